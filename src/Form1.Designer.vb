@@ -139,6 +139,7 @@ Partial Friend Class Form1
         Me.dGrid.AccessibleName = ""
         Me.dGrid.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.dGrid.DataMember = ""
+        Me.dGrid.DataSource = Me.DsWariate1.TF003SYWRATPLMSIT
         Me.dGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.dGrid.Location = New System.Drawing.Point(24, 72)
         Me.dGrid.Name = "dGrid"
@@ -180,6 +181,7 @@ Partial Friend Class Form1
         '
         Me.dGrid2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Bottom), System.Windows.Forms.AnchorStyles)
         Me.dGrid2.DataMember = ""
+        Me.dGrid2.DataSource = Me.DsWariateMeisai1.TF003SYWRATPLMSIT
         Me.dGrid2.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.dGrid2.Location = New System.Drawing.Point(520, 72)
         Me.dGrid2.Name = "dGrid2"

@@ -34,7 +34,7 @@ Friend Class Form1
             'Connect Database
             Dim DB As New DbConnect
             '-- Connectionオブジェクトの作成
-            DB.Connect(Catalog.Text, hConnection)
+            DB.ConnectDb(Catalog.Text, hConnection)
             If RB1.Checked = True Then
                 GetShukaArea()
             End If

@@ -122,7 +122,7 @@ Partial Public Class Form2
         ' rows and later ones stay empty; the grids below are still rebound.
         Try
             Dim oDbConnect As New DbConnect
-            Call oDbConnect.DBConnect(Me.CataLog.Text, hConnection)
+            Call oDbConnect.ConnectDb(Me.CataLog.Text, hConnection)
             ' All eight datasets are cleared first, so a refill shows only the current criteria.
             Me.DsSashizu1.Clear()
             Me.DsSashizuMeisai1.Clear()
@@ -301,7 +301,7 @@ Partial Public Class Form2
         End With
         Me.daRirekiMeisai.Update(Me.DsRirekiMeisai1)
     End Sub
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim dr As DataRow
 
 

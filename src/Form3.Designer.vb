@@ -394,6 +394,7 @@ Partial Class Form3
         'KeiroGrid
         '
         Me.KeiroGrid.DataMember = ""
+        Me.KeiroGrid.DataSource = Me.DsKeiroM1.TF001KEIROM
         Me.KeiroGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.KeiroGrid.Location = New System.Drawing.Point(16, 72)
         Me.KeiroGrid.Name = "KeiroGrid"
@@ -418,6 +419,7 @@ Partial Class Form3
         'KeiroRouteGrid
         '
         Me.KeiroRouteGrid.DataMember = ""
+        Me.KeiroRouteGrid.DataSource = Me.DsKeiroRouteM1.TF001KRRTM
         Me.KeiroRouteGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.KeiroRouteGrid.Location = New System.Drawing.Point(16, 216)
         Me.KeiroRouteGrid.Name = "KeiroRouteGrid"
@@ -427,6 +429,7 @@ Partial Class Form3
         'RouteGrid
         '
         Me.RouteGrid.DataMember = ""
+        Me.RouteGrid.DataSource = Me.DsRouteM1.TF001SEIRTM
         Me.RouteGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.RouteGrid.Location = New System.Drawing.Point(16, 344)
         Me.RouteGrid.Name = "RouteGrid"
@@ -479,6 +482,7 @@ Partial Class Form3
         'KRHinmDataGrid
         '
         Me.KRHinmDataGrid.DataMember = ""
+        Me.KRHinmDataGrid.DataSource = Me.DsKeiroRouteHinM1.TF001KRRTHINM
         Me.KRHinmDataGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.KRHinmDataGrid.Location = New System.Drawing.Point(16, 448)
         Me.KRHinmDataGrid.Name = "KRHinmDataGrid"
