@@ -1,0 +1,66 @@
+''' <summary>
+''' Test helpers: rows put into the test catalog through SqlClient, and the events a user raises on
+''' the forms' controls.
+''' </summary>
+Module Db
+
+    Private ReadOnly Tables As String() = {"TF003SYWRATPLT", "TF003SYWRATPLMSIT", "TF002HNBPLT", "TF002HNBPLMSIT", "TF002SISYKPLT", "TF002SISYKPLMSIT",
+        "TF004SYKSSZT", "TF004SYKSSZMSIT", "TF004KRPLT", "TF004KRPLMSIT", "TF004SYKKIRT", "TF004SYKKIRMSIT", "TF005TRHKRRKT", "TF005TRHKRRKMSIT",
+        "TF001KEIROM", "TF001KRRTM", "TF001SEIRTM", "TF001KRRTHINM"}
+
+    Private Function Execute(ByVal statement As String, ByVal values As Object()) As Object
+        Dim connection As SqlConnection = Nothing
+        Call New ZaikoChk.DbConnect().ConnectDb("F001", connection)
+        Using connection
+            Dim command As New SqlCommand(statement, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
+    Public Sub Insert(ByVal table As String, ByVal ParamArray values As Object())
+        Execute("INSERT INTO dbo." & table & " VALUES (" & String.Join(", ", Enumerable.Range(0, values.Length).Select(Function(i) "@p" & i)) & ")", values)
+    End Sub
+
+    Public Function Scalar(ByVal statement As String, ByVal ParamArray values As Object()) As Object
+        Return Execute(statement, values)
+    End Function
+
+    Public Sub EmptyTables()
+        Execute(String.Join("; ", Tables.Select(Function(t) "DELETE FROM dbo." & t)), New Object() {})
+    End Sub
+
+    ''' <summary>Raises a protected event method (OnClick, OnDoubleClick) as a user's click does.</summary>
+    Public Sub Raise(ByVal control As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Makes row the current row of the grid, as a click on it does, and raises the event.</summary>
+    Public Sub ClickRow(ByVal grid As DataGrid, ByVal row As Integer, Optional ByVal method As String = "OnClick")
+        grid.BindingContext(grid.DataSource, grid.DataMember).Position = row
+        Raise(grid, method)
+    End Sub
+
+    Public Function Rows(ByVal grid As DataGrid) As DataRow()
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToArray()
+    End Function
+
+End Module
+
+''' <summary>Each test starts on empty tables and ends with every form it opened closed.</summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Protected Sub New()
+        EmptyTables()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            form.Dispose()
+        Next
+    End Sub
+
+End Class
