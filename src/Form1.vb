@@ -16,7 +16,15 @@ Friend Class Form1
         InitializeComponent()
 
         'InitializeComponent() 呼び出しの後で初期化を追加します。
+        ' Mono ends the program on an exception that an event handler lets through (a click on an
+        ' empty grid) unless Application.ThreadException is handled, where .NET shows it and goes on.
+        RemoveHandler Application.ThreadException, AddressOf ShowThreadException
+        AddHandler Application.ThreadException, AddressOf ShowThreadException
 
+    End Sub
+
+    Private Shared Sub ShowThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+        If New ThreadExceptionDialog(e.Exception).ShowDialog() = DialogResult.Abort Then Application.Exit()
     End Sub
 
 #End Region
