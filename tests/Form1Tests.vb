@@ -25,10 +25,19 @@ Public Class Form1Tests
         Assert.Equal(New String() {"1201", "1202"}, Rows(Main.dGrid2).Select(Function(r) CStr(r("HINCD"))))
     End Sub
 
-    <Fact>
-    Public Sub SalesPlanSearchTotalsSales()
+    Private Sub InsertSalesPlan()
         Insert("TF002HNBPLT", "01", "K1", "201", "1000001", "2005", "12", "1", "20050321")
         Insert("TF002HNBPLMSIT", "01", "K1", "201", "1000001", "2005", "12", "1", "20050321", "1201", 30)
+    End Sub
+
+    Private Sub InsertFarmPlan()
+        Insert("TF002SISYKPLT", "301", "2005", "2005", "12", "20050321", "1")
+        Insert("TF002SISYKPLMSIT", "301", "2005", "2005", "12", "20050321", "1", "1201", 40, 35)
+    End Sub
+
+    <Fact>
+    Public Sub SalesPlanSearchTotalsSales()
+        InsertSalesPlan()
         Insert("TF002HNBPLMSIT", "01", "K2", "201", "1000001", "2005", "12", "1", "20050321", "1201", 1200)
         Main.RB2.Checked = True
         Main.Week.Text = "12"
@@ -39,8 +48,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub FarmPlanSearchTotalsPlannedAndRequested()
-        Insert("TF002SISYKPLT", "301", "2005", "2005", "12", "20050321", "1")
-        Insert("TF002SISYKPLMSIT", "301", "2005", "2005", "12", "20050321", "1", "1201", 40, 35)
+        InsertFarmPlan()
         Insert("TF002SISYKPLMSIT", "301", "2005", "2005", "12", "20050322", "1", "1201", 8, 6)
         Main.RB3.Checked = True
         Main.Week.Text = "12"
@@ -72,14 +80,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ClickingASalesPlanRowTakesItsOwnColumns()
-        Insert("TF002HNBPLT", "01", "K1", "201", "1000001", "2005", "12", "1", "20050321")
-        Insert("TF002HNBPLMSIT", "01", "K1", "201", "1000001", "2005", "12", "1", "20050321", "1201", 30)
+    Public Sub ClickingAPlanRowTakesTheColumnsOfItsMode()
+        InsertSalesPlan()
+        InsertFarmPlan()
         Main.RB2.Checked = True
         Main.Week.Text = "12"
         Main.Button1.PerformClick()
         ClickRow(Main.dGrid, 0)
         Assert.Equal(New String() {"12", "1201", "201"}, {Main.Week.Text, Main.Hincd.Text, Main.JgsCd.Text})
+        Main.RB3.Checked = True
+        Main.JgsCd.Text = ""
+        Main.Button1.PerformClick()
+        ClickRow(Main.dGrid, 0)
+        Assert.Equal(New String() {"12", "1201", "301"}, {Main.Week.Text, Main.Hincd.Text, Main.JgsCd.Text})
+        Assert.Equal("データ件数は 1 件です。　計画数は 40 です。 　依頼数は 35 です。", Main.dGrid.CaptionText)
     End Sub
 
     <Fact>
