@@ -23,11 +23,11 @@ Friend Class Form1
 
     End Sub
 
+#End Region
+
     Private Shared Sub ShowThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         If New ThreadExceptionDialog(e.Exception).ShowDialog() = DialogResult.Abort Then Application.Exit()
     End Sub
-
-#End Region
 
     Private hConnection As SqlConnection
     Private Suryo1 As Integer = 0
