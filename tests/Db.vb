@@ -8,7 +8,7 @@ Module Db
         "TF004SYKSSZT", "TF004SYKSSZMSIT", "TF004KRPLT", "TF004KRPLMSIT", "TF004SYKKIRT", "TF004SYKKIRMSIT", "TF005TRHKRRKT", "TF005TRHKRRKMSIT",
         "TF001KEIROM", "TF001KRRTM", "TF001SEIRTM", "TF001KRRTHINM"}
 
-    Private Function Execute(ByVal statement As String, ByVal values As Object()) As Object
+    Public Function Scalar(ByVal statement As String, ByVal ParamArray values As Object()) As Object
         Dim connection As SqlConnection = Nothing
         Call New ZaikoChk.DbConnect().ConnectDb("F001", connection)
         Using connection
@@ -21,26 +21,20 @@ Module Db
     End Function
 
     Public Sub Insert(ByVal table As String, ByVal ParamArray values As Object())
-        Execute("INSERT INTO dbo." & table & " VALUES (" & String.Join(", ", Enumerable.Range(0, values.Length).Select(Function(i) "@p" & i)) & ")", values)
+        Scalar("INSERT INTO dbo." & table & " VALUES (" & String.Join(", ", Enumerable.Range(0, values.Length).Select(Function(i) "@p" & i)) & ")", values)
     End Sub
-
-    Public Function Scalar(ByVal statement As String, ByVal ParamArray values As Object()) As Object
-        Return Execute(statement, values)
-    End Function
 
     Public Sub EmptyTables()
-        Execute(String.Join("; ", Tables.Select(Function(t) "DELETE FROM dbo." & t)), New Object() {})
+        Scalar(String.Join("; ", Tables.Select(Function(t) "DELETE FROM dbo." & t)))
     End Sub
 
-    ''' <summary>Raises a protected event method (OnClick, OnDoubleClick) as a user's click does.</summary>
-    Public Sub Raise(ByVal control As Control, ByVal method As String)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Makes row the current row of the grid, as a click on it does, and raises the event.</summary>
+    ''' <summary>
+    ''' Makes row the current row of the grid, as a click on it does, and raises the event through
+    ''' its protected method (OnClick, OnDoubleClick).
+    ''' </summary>
     Public Sub ClickRow(ByVal grid As DataGrid, ByVal row As Integer, Optional ByVal method As String = "OnClick")
         grid.BindingContext(grid.DataSource, grid.DataMember).Position = row
-        Raise(grid, method)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
     End Sub
 
     Public Function Rows(ByVal grid As DataGrid) As DataRow()
