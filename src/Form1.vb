@@ -124,6 +124,10 @@ Friend Class Form1
     ''' </summary>
     Private Sub GetShukaArea()
         'Get WARIATE DATA 
+        ' Mono's DataGrid loses its rows and later clicks when a bound table is cleared and filled,
+        ' so both grids are unbound here and bound again after each Fill.
+        Me.dGrid.DataSource = Nothing
+        Me.dGrid2.DataSource = Nothing
         Me.DsWariate1.Clear()
         Me.DsWariateMeisai1.Clear()
         Me.dGrid.ReadOnly() = True
@@ -165,6 +169,8 @@ Friend Class Form1
 
     Private Sub GetZaikoHanbai()
         'Get DATA 
+        Me.dGrid.DataSource = Nothing
+        Me.dGrid2.DataSource = Nothing
         Me.DsHanbai1.Clear()
         Me.DsHanbaiMeisai1.Clear()
         Me.dGrid.ReadOnly() = True
@@ -208,6 +214,8 @@ Friend Class Form1
     ''' (IRISUU). The summary join pairs the header's SKYTBI with the detail's SKAHZK.
     ''' </summary>
     Private Sub GetSaienShuka()
+        Me.dGrid.DataSource = Nothing
+        Me.dGrid2.DataSource = Nothing
         Me.DsSaien1.Clear()
         Me.DsSaienMeisai1.Clear()
         Me.dGrid.ReadOnly() = True

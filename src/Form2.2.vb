@@ -123,6 +123,12 @@ Partial Public Class Form2
         Try
             Dim oDbConnect As New DbConnect
             Call oDbConnect.ConnectDb(Me.CataLog.Text, hConnection)
+            ' Mono's DataGrid loses its rows and later clicks when a bound table is cleared and
+            ' filled, so the grids are unbound here; the Set* routines below bind them again.
+            SashizuTGrid.DataSource = Nothing
+            SashizuMGrid.DataSource = Nothing
+            WorkTGrid.DataSource = Nothing
+            WorkMGrid.DataSource = Nothing
             ' All eight datasets are cleared first, so a refill shows only the current criteria.
             Me.DsSashizu1.Clear()
             Me.DsSashizuMeisai1.Clear()

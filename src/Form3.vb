@@ -95,6 +95,9 @@ Public Class Form3
     '-----------------------------------------------------------------
     Private Sub SetKeiroM()
 
+        ' Mono's DataGrid loses its rows and later clicks when a bound table is cleared and filled,
+        ' so each grid is unbound before its Clear and bound again after its Fill.
+        Me.KeiroGrid.DataSource = Nothing
         ' Clear first, otherwise Fill adds the new rows to the previous result.
         Me.DsKeiroM1.Clear()
 
@@ -121,6 +124,7 @@ Public Class Form3
     '-----------------------------------------------------------------
     Private Sub SetKeiroRouteM()
 
+        Me.KeiroRouteGrid.DataSource = Nothing
         Me.DsKeiroRouteM1.Clear()
 
         Me.KeiroRouteGrid.ReadOnly = True
@@ -140,6 +144,7 @@ Public Class Form3
     '-----------------------------------------------------------------
     Private Sub SetRouteM()
 
+        Me.RouteGrid.DataSource = Nothing
         Me.DsRouteM1.Clear()
 
         Me.RouteGrid.ReadOnly = True
@@ -158,6 +163,7 @@ Public Class Form3
     '-----------------------------------------------------------------
     Private Sub SetKeiroRouteHinM()
 
+        Me.KRHinmDataGrid.DataSource = Nothing
         Me.DsKeiroRouteHinM1.Clear()
 
         Me.KRHinmDataGrid.ReadOnly = True

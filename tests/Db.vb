@@ -29,12 +29,15 @@ Module Db
     End Sub
 
     ''' <summary>
-    ''' Makes row the current row of the grid, as a click on it does, and raises the event through
-    ''' its protected method (OnClick, OnDoubleClick).
+    ''' Clicks row as a user does: the grid's own mouse handling (OnMouseDown, OnMouseUp) at the
+    ''' centre of the row's first cell, then the click itself (OnClick, OnDoubleClick).
     ''' </summary>
     Public Sub ClickRow(ByVal grid As DataGrid, ByVal row As Integer, Optional ByVal method As String = "OnClick")
-        grid.BindingContext(grid.DataSource, grid.DataMember).Position = row
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})
+        Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, 0)
+        Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
+        For Each name As String In New String() {"OnMouseDown", "OnMouseUp", method}
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {If(name = method, EventArgs.Empty, mouse)})
+        Next
     End Sub
 
     Public Function Rows(ByVal grid As DataGrid) As DataRow()

@@ -74,9 +74,13 @@ Public Class Form1Tests
     Public Sub ClickingASummaryRowSearchesForIt()
         Main.Week.Text = "12"
         Main.Button1.PerformClick()
-        ClickRow(Main.dGrid, 1)
-        Assert.Equal(New String() {"12", "1301", "1000001"}, {Main.Week.Text, Main.Hincd.Text, Main.JgsCd.Text})
-        Assert.Equal("データ件数は 1 件です。　割当数は 4 です。", Main.dGrid.CaptionText)
+        For Each hincd As String In New String() {"", "1"}
+            Main.Hincd.Text = hincd
+            Main.Button1.PerformClick()
+            ClickRow(Main.dGrid, 1)
+            Assert.Equal(New String() {"12", "1301", "1000001"}, {Main.Week.Text, Main.Hincd.Text, Main.JgsCd.Text})
+            Assert.Equal("データ件数は 1 件です。　割当数は 4 です。", Main.dGrid.CaptionText)
+        Next
     End Sub
 
     <Fact>

@@ -4,11 +4,12 @@ Public Class Form2Tests
     Private ReadOnly Check As New ZaikoChk.Form2()
 
     Public Sub New()
-        ' Instructions A001 and A002 (no destination) of 2005-03-21 and A001 of the next day, each
+        ' Instructions A001 and A002 (no destination, already sent) of 2005-03-21 and A001 of the next day, each
         ' with plan, route and history rows; history A001 has branches 01, 02 and 11.
         For Each key As String() In {New String() {"20050321", "A001"}, New String() {"20050321", "A002"}, New String() {"20050322", "A001"}}
             Dim destination As Object = If(key(1) = "A002", DBNull.Value, "1000001")
-            Insert("TF004SYKSSZT", key(0), key(1), "1", "2005", "12", "101", "20050321", "M01", "K0000000001", "R0001", "U001", destination, DBNull.Value)
+            Dim sent As Object = If(key(1) = "A002", "05/03/20 00:00:00", DBNull.Value)
+            Insert("TF004SYKSSZT", key(0), key(1), "1", "2005", "12", "101", "20050321", "M01", "K0000000001", "R0001", "U001", destination, sent)
             Insert("TF004SYKSSZMSIT", key(0), key(1), "1201", 10)
             Insert("TF004KRPLT", key(0), key(1), "1000001")
             Insert("TF004KRPLMSIT", key(0), key(1), "1201", 10)
@@ -77,10 +78,13 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub DoubleClickingAnInstructionSearchesForIt()
-        Search("20050321", "A00", "")
-        ClickRow(Check.SashizuTGrid, 1, "OnDoubleClick")
-        Assert.Equal(New String() {"20050321", "A002", ""}, {Check.SashizuYmd.Text, Check.SashzuNo.Text, Check.TodokeCd.Text})
-        Assert.Equal("出荷指図　データ件数は 1 件です。", Check.SashizuTGrid.CaptionText)
+        Search("20050322", "A00", "")
+        For Each i As Integer In Enumerable.Range(0, 2)
+            Search("20050321", "A00", "")
+            ClickRow(Check.SashizuTGrid, 1, "OnDoubleClick")
+            Assert.Equal(New String() {"20050321", "A002", ""}, {Check.SashizuYmd.Text, Check.SashzuNo.Text, Check.TodokeCd.Text})
+            Assert.Equal("出荷指図　データ件数は 1 件です。", Check.SashizuTGrid.CaptionText)
+        Next
     End Sub
 
     <Fact>
@@ -98,8 +102,8 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub DoubleClickingARouteOpensItsRouteMasters()
-        Search("20050321", "A002", "")
-        ClickRow(Check.WorkTGrid, 0, "OnDoubleClick")
+        Search("20050321", "A00", "")
+        ClickRow(Check.WorkTGrid, 1, "OnDoubleClick")
         Dim masters As ZaikoChk.Form3 = Application.OpenForms.OfType(Of ZaikoChk.Form3)().Single()
         Assert.Equal(New String() {"TA002", "MA002", "R002"}, {masters.TodokeCd.Text, masters.ShukaCd.Text, masters.Route.Text})
     End Sub
@@ -117,7 +121,7 @@ Public Class Form2Tests
         Search("20050321", "A001", "")
         Check.Button4.PerformClick()
         Assert.Equal("01", Check.SashizuEdaNo.Text)
-        Assert.Equal("05/03/21 00:00:00|", Scalar("SELECT GROUP_CONCAT(COALESCE(HOSTSJIK, ''), '|') FROM TF004SYKSSZT WHERE SYKSSZB = @p0", "20050321"))
+        Assert.Equal("05/03/21 00:00:00|05/03/20 00:00:00", Scalar("SELECT GROUP_CONCAT(COALESCE(HOSTSJIK, ''), '|') FROM TF004SYKSSZT WHERE SYKSSZB = @p0", "20050321"))
         For Each table As String In New String() {"TF005TRHKRRKT", "TF005TRHKRRKMSIT"}
             Assert.Equal("01 20050321 1,02  0,11  0", Scalar("SELECT GROUP_CONCAT(SSZEDB || ' ' || COALESCE(DENSOBI1, '') || ' ' || DENFLG1) FROM " & table & " WHERE SYKSSZB = @p0 AND SSZNO = @p1", "20050321", "A001"))
         Next

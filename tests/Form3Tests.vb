@@ -51,17 +51,22 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub ClickingARouteTakesItsCodesAndReloadsAll()
-        ClickRow(Masters.KeiroGrid, 1)
-        Assert.Equal(New String() {"K0000000002", "M02", "T000002", "R0002"}, {Masters.KeiroCd.Text, Masters.ShukaCd.Text, Masters.TodokeCd.Text, Masters.Route.Text})
-        Assert.Equal(New Integer() {1, 1, 1, 1}, Counts())
+        For Each i As Integer In Enumerable.Range(0, 2)
+            Masters.Button2.PerformClick()
+            ClickRow(Masters.KeiroGrid, 1)
+            Assert.Equal(New String() {"K0000000002", "M02", "T000002", "R0002"}, {Masters.KeiroCd.Text, Masters.ShukaCd.Text, Masters.TodokeCd.Text, Masters.Route.Text})
+            Assert.Equal(New Integer() {1, 1, 1, 1}, Counts())
+        Next
     End Sub
 
     <Fact>
     Public Sub ClickingARouteRouteRowReloadsOnlyRoutesAndItems()
-        Masters.Button1.PerformClick()
-        ClickRow(Masters.KeiroRouteGrid, 0)
-        Assert.Equal(New String() {"K0000000001", "R0001"}, {Masters.KeiroCd.Text, Masters.Route.Text})
-        Assert.Equal(New Integer() {2, 2, 1, 1}, Counts())
+        For Each i As Integer In Enumerable.Range(0, 2)
+            Masters.Button2.PerformClick()
+            ClickRow(Masters.KeiroRouteGrid, 1)
+            Assert.Equal(New String() {"K0000000002", "R0002"}, {Masters.KeiroCd.Text, Masters.Route.Text})
+            Assert.Equal(New Integer() {2, 2, 1, 1}, Counts())
+        Next
     End Sub
 
 End Class
