@@ -4,8 +4,8 @@ Public Class Form2Tests
     Private ReadOnly Check As New ZaikoChk.Form2()
 
     Public Sub New()
-        ' Instructions A001 and A002 (no destination, already sent) of 2005-03-21 and A001 of the next day, each
-        ' with plan, route and history rows; history A001 has branches 01, 02 and 11.
+        ' Instructions A001 and A002 (no destination, already sent) of 2005-03-21 and A001 of the
+        ' next day, each with plan, route and history rows; history A001 has branches 01, 02 and 11.
         For Each key As String() In {New String() {"20050321", "A001"}, New String() {"20050321", "A002"}, New String() {"20050322", "A001"}}
             Dim destination As Object = If(key(1) = "A002", DBNull.Value, "1000001")
             Dim sent As Object = If(key(1) = "A002", "05/03/20 00:00:00", DBNull.Value)
@@ -79,7 +79,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub DoubleClickingAnInstructionSearchesForIt()
         Search("20050322", "A00", "")
-        For Each i As Integer In Enumerable.Range(0, 2)
+        For i As Integer = 1 To 2
             Search("20050321", "A00", "")
             ClickRow(Check.SashizuTGrid, 1, "OnDoubleClick")
             Assert.Equal(New String() {"20050321", "A002", ""}, {Check.SashizuYmd.Text, Check.SashzuNo.Text, Check.TodokeCd.Text})

@@ -51,7 +51,7 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub ClickingARouteTakesItsCodesAndReloadsAll()
-        For Each i As Integer In Enumerable.Range(0, 2)
+        For i As Integer = 1 To 2
             Masters.Button2.PerformClick()
             ClickRow(Masters.KeiroGrid, 1)
             Assert.Equal(New String() {"K0000000002", "M02", "T000002", "R0002"}, {Masters.KeiroCd.Text, Masters.ShukaCd.Text, Masters.TodokeCd.Text, Masters.Route.Text})
@@ -61,7 +61,7 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub ClickingARouteRouteRowReloadsOnlyRoutesAndItems()
-        For Each i As Integer In Enumerable.Range(0, 2)
+        For i As Integer = 1 To 2
             Masters.Button2.PerformClick()
             ClickRow(Masters.KeiroRouteGrid, 1)
             Assert.Equal(New String() {"K0000000002", "R0002"}, {Masters.KeiroCd.Text, Masters.Route.Text})
