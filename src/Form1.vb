@@ -53,6 +53,7 @@ Friend Class Form1
                 GetSaienShuka()
             End If
         Catch excpn As Exception
+            MsgBox(excpn.Message)
         End Try
     End Sub
 
@@ -68,6 +69,8 @@ Friend Class Form1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Cursor.Current = Cursors.WaitCursor
+        ' A clear before any search first opens the connection that a search would.
+        If hConnection Is Nothing Then Call New DbConnect().ConnectDb(Catalog.Text, hConnection)
         ' Week is matched with "=", not LIKE, so an empty box only finds rows whose WEEK is empty.
         ' The emptied product and site codes become "%" and match every row.
         Me.Week.Text = ""
@@ -88,6 +91,8 @@ Friend Class Form1
         'Get Current Row Value.
         Dim bm As BindingManagerBase = dGrid.BindingContext.Item(dGrid.DataSource, _
                                                             dGrid.DataMember)
+        ' A search that found nothing leaves no current row to take.
+        If bm.Count = 0 Then Exit Sub
         Dim drv As DataRowView
         Dim dr As DataRow
         drv = CType(bm.Current, DataRowView)

@@ -43,6 +43,8 @@ Partial Public Class Form2
         ' Asking the grid's own BindingContext for its DataSource and DataMember returns the
         ' manager the grid uses, so Current is the selected row.
         Dim oBindingManager As BindingManagerBase = Me.SashizuTGrid.BindingContext.Item(Me.SashizuTGrid.DataSource, Me.SashizuTGrid.DataMember)
+        ' A search that found nothing leaves no current row to take.
+        If oBindingManager.Count = 0 Then Exit Sub
         Dim oCurrentRow As DataRow
         Dim oCurrentRowView As DataRowView = oBindingManager.Current
         oCurrentRow = oCurrentRowView.Row
@@ -66,6 +68,7 @@ Partial Public Class Form2
 
     Private Sub WorkTGrid_Click(ByVal sender As Object, ByVal ne As System.EventArgs) Handles WorkTGrid.Click
         Dim oBindingManager As BindingManagerBase = Me.WorkTGrid.BindingContext.Item(Me.WorkTGrid.DataSource, Me.WorkTGrid.DataMember)
+        If oBindingManager.Count = 0 Then Exit Sub
         Dim oCurrentRow As DataRow
         Dim oCurrentRowView As DataRowView = oBindingManager.Current
         oCurrentRow = oCurrentRowView.Row
@@ -88,17 +91,18 @@ Partial Public Class Form2
 
     Private Sub WorkTGrid_DoubleClick(ByVal sender As Object, ByVal ne As System.EventArgs) Handles WorkTGrid.DoubleClick
         Dim oBindingManager As BindingManagerBase = Me.WorkTGrid.BindingContext.Item(Me.WorkTGrid.DataSource, Me.WorkTGrid.DataMember)
+        If oBindingManager.Count = 0 Then Exit Sub
         Dim oCurrentRow As DataRow
         Dim oCurrentRowView As DataRowView = oBindingManager.Current
         oCurrentRow = oCurrentRowView.Row
 
-        ' Route rows give destination, shipping code and route from columns 7, 5 and 14;
-        ' double-clicking a history row does nothing.
+        ' Route rows give destination, shipping code and route from columns 7, 5 and 14, a null as
+        ' a blank; double-clicking a history row does nothing.
         If Me.RB1.Checked Then
             Dim Form3 As New Form3
-            Form3.TodokeCd.Text = oCurrentRow(7)
-            Form3.ShukaCd.Text = oCurrentRow(5)
-            Form3.Route.Text = oCurrentRow(14)
+            Form3.TodokeCd.Text = oCurrentRow(7).ToString()
+            Form3.ShukaCd.Text = oCurrentRow(5).ToString()
+            Form3.Route.Text = oCurrentRow(14).ToString()
             Form3.Show()
         End If
 
@@ -118,8 +122,8 @@ Partial Public Class Form2
 
     Private Sub InitData()
 
-        ' Connection and fill errors are caught here, so tables filled before a failure keep their
-        ' rows and later ones stay empty; the grids below are still rebound.
+        ' Connection and fill errors are caught and shown here, so tables filled before a failure
+        ' keep their rows and later ones stay empty; the grids below are still rebound.
         Try
             Dim oDbConnect As New DbConnect
             Call oDbConnect.ConnectDb(Me.CataLog.Text, hConnection)
@@ -229,7 +233,7 @@ Partial Public Class Form2
             Me.daRirekiMeisai.Fill(Me.DsRirekiMeisai1, "TF005TRHKRRKMSIT")
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         ' The tables are rebound after filling so the captions show the new record counts;
         ' whichever radio buttons are checked pick what each grid shows.

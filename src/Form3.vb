@@ -18,7 +18,7 @@ Public Class Form3
             ' On load only the route table is filled. The others wait for a search or a row click.
             Call SetKeiroM()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -27,7 +27,7 @@ Public Class Form3
             '生鮮データベースとのコネクション作成
             Dim cDbConnect As New DbConnect
             ' Reconnecting on each search lets a changed catalog take effect. Any failure is
-            ' caught and ignored, and the grids keep their earlier rows.
+            ' caught and shown; a failed connect leaves the grids with their earlier rows.
             Call cDbConnect.ConnectDb(Me.Catalog.Text, hConnection)
 
             Call SetKeiroM()
@@ -35,7 +35,7 @@ Public Class Form3
             Call SetRouteM()
             Call SetKeiroRouteHinM()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -46,7 +46,8 @@ Public Class Form3
         Me.TodokeCd.Text = ""
         Me.Route.Text = ""
 
-        ' Clear reloads on the existing connection without reconnecting.
+        ' Clear reloads on the existing connection, opening one only when loading could not.
+        If hConnection Is Nothing Then Call New DbConnect().ConnectDb(Me.Catalog.Text, hConnection)
         Call SetKeiroM()
         Call SetKeiroRouteM()
         Call SetRouteM()
@@ -55,6 +56,8 @@ Public Class Form3
 
     Private Sub KeiroGrid_Click(ByVal sender As Object, ByVal ne As System.EventArgs) Handles KeiroGrid.Click
         Dim dg As BindingManagerBase = KeiroGrid.BindingContext(KeiroGrid.DataSource, KeiroGrid.DataMember)
+        ' A search that found nothing leaves no current row to take.
+        If dg.Count = 0 Then Exit Sub
         Dim dv As DataRowView = CType(dg.Current, DataRowView)
         Dim dr As DataRow = dv.Row
 
@@ -78,6 +81,7 @@ Public Class Form3
     '-----------------------------------------------------------------
     Private Sub KeiroRouteGrid_Click(ByVal sender As Object, ByVal ne As System.EventArgs) Handles KeiroRouteGrid.Click
         Dim dg As BindingManagerBase = KeiroRouteGrid.BindingContext(KeiroRouteGrid.DataSource, KeiroRouteGrid.DataMember)
+        If dg.Count = 0 Then Exit Sub
         Dim dv As DataRowView = CType(dg.Current, DataRowView)
         Dim dr As DataRow = dv.Row
 

@@ -30,15 +30,35 @@ Module Db
 
     ''' <summary>
     ''' Clicks row as a user does: the grid's own mouse handling (OnMouseDown, OnMouseUp) at the
-    ''' centre of the row's first cell, then the click itself (OnClick, OnDoubleClick).
+    ''' centre of the row's first cell, then the click itself (OnClick, OnDoubleClick). Row -1
+    ''' clicks the centre of the grid, as on a grid with no rows.
     ''' </summary>
     Public Sub ClickRow(ByVal grid As DataGrid, ByVal row As Integer, Optional ByVal method As String = "OnClick")
-        Dim cell As Drawing.Rectangle = grid.GetCellBounds(row, 0)
+        Dim cell As Drawing.Rectangle = If(row < 0, grid.ClientRectangle, grid.GetCellBounds(row, 0))
         Dim mouse As New MouseEventArgs(MouseButtons.Left, 1, cell.X + cell.Width \ 2, cell.Y + cell.Height \ 2, 0)
         For Each name As String In New String() {"OnMouseDown", "OnMouseUp", method}
             GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {If(name = method, EventArgs.Empty, mouse)})
         Next
     End Sub
+
+    ''' <summary>
+    ''' Runs action and returns the text of the message box that it shows (Mono's MessageBoxForm),
+    ''' closing the box; Nothing when it shows none.
+    ''' </summary>
+    Public Function Message(ByVal action As Action) As String
+        Dim shown As String = Nothing
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                           shown = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
 
     Public Function Rows(ByVal grid As DataGrid) As DataRow()
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().ToArray()

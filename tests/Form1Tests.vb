@@ -61,6 +61,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub ClearEmptiesTheBoxesAndSearchesForAnEmptyWeek()
         Insert("TF003SYWRATPLMSIT", "101", "2005", "", "20050321", "1000002", "1", "20050322", "1401", 3)
+        ' First before any search, then after one.
+        Main.Button4.PerformClick()
+        Assert.Equal("データ件数は 1 件です。　割当数は 3 です。", Main.dGrid2.CaptionText)
         Main.Week.Text = "12"
         Main.Hincd.Text = "12"
         Main.JgsCd.Text = "1"
@@ -72,6 +75,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ClickingASummaryRowSearchesForIt()
+        Main.Week.Text = "99"
+        Main.Button1.PerformClick()
+        ClickRow(Main.dGrid, -1)
+        Assert.Equal("99", Main.Week.Text)
         Main.Week.Text = "12"
         Main.Button1.PerformClick()
         For Each hincd As String In New String() {"", "1"}
@@ -110,12 +117,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AMissingCatalogLeavesTheGridsAsTheyWere()
+    Public Sub AMissingCatalogIsShownAndLeavesTheGridsAsTheyWere()
         Main.Week.Text = "12"
         Main.Button1.PerformClick()
         Main.Catalog.Text = "NOSUCH"
         Main.Hincd.Text = "13"
-        Main.Button1.PerformClick()
+        Assert.Contains("NOSUCH", Message(AddressOf Main.Button1.PerformClick))
         Assert.Equal("データ件数は 2 件です。　割当数は 19 です。", Main.dGrid.CaptionText)
         Assert.Equal(2, Rows(Main.dGrid).Length)
     End Sub

@@ -50,6 +50,8 @@ Public Class Form2Tests
         Assert.Equal("出荷経路　データ件数は 2 件です。", Check.WorkTGrid.CaptionText)
         Assert.Equal("出荷経路明細　データ件数は 2 件です。", Check.WorkMGrid.CaptionText)
         Assert.Equal(New Integer() {2, 2, 3, 3}, {Check.DsPlan1.TF004KRPLT.Rows.Count, Check.DsPlanMeisai1.TF004KRPLMSIT.Rows.Count, Check.DsRireki1.TF005TRHKRRKT.Rows.Count, Check.DsRirekiMeisai1.TF005TRHKRRKMSIT.Rows.Count})
+        Check.CataLog.Text = "NOSUCH"
+        Assert.Contains("NOSUCH", Message(Sub() Search("20050321", "A00", "0")))
     End Sub
 
     <Fact>
@@ -78,6 +80,9 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub DoubleClickingAnInstructionSearchesForIt()
+        Search("20050323", "A00", "")
+        ClickRow(Check.SashizuTGrid, -1, "OnDoubleClick")
+        Assert.Equal("20050323", Check.SashizuYmd.Text)
         Search("20050322", "A00", "")
         For i As Integer = 1 To 2
             Search("20050321", "A00", "")
@@ -89,6 +94,11 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub ClickingARouteOrHistoryRowSearchesForIt()
+        Search("20050323", "A00", "")
+        ClickRow(Check.WorkTGrid, -1)
+        ClickRow(Check.WorkTGrid, -1, "OnDoubleClick")
+        Assert.Equal("20050323", Check.SashizuYmd.Text)
+        Assert.Empty(Application.OpenForms.OfType(Of ZaikoChk.Form3)())
         Search("20050321", "A00", "1")
         ClickRow(Check.WorkTGrid, 1)
         Assert.Equal(New String() {"20050321", "A002", "1"}, {Check.SashizuYmd.Text, Check.SashzuNo.Text, Check.SashizuEdaNo.Text})
@@ -106,6 +116,11 @@ Public Class Form2Tests
         ClickRow(Check.WorkTGrid, 1, "OnDoubleClick")
         Dim masters As ZaikoChk.Form3 = Application.OpenForms.OfType(Of ZaikoChk.Form3)().Single()
         Assert.Equal(New String() {"TA002", "MA002", "R002"}, {masters.TodokeCd.Text, masters.ShukaCd.Text, masters.Route.Text})
+        Insert("TF004SYKKIRT", "20050323", "A003", "K0000000001", "01", "01", DBNull.Value, "02", DBNull.Value, "", "", "U001", "", "", "", DBNull.Value)
+        Search("20050323", "A003", "")
+        ClickRow(Check.WorkTGrid, 0, "OnDoubleClick")
+        masters = Application.OpenForms.OfType(Of ZaikoChk.Form3)().Last()
+        Assert.Equal("", masters.TodokeCd.Text & masters.ShukaCd.Text & masters.Route.Text)
     End Sub
 
     <Fact>

@@ -27,6 +27,16 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
+    Public Sub AFailedOpeningIsShownAndClearThenConnects()
+        Dim failed As New ZaikoChk.Form3()
+        failed.Catalog.Text = "NOSUCH"
+        Assert.Contains("NOSUCH", Message(AddressOf failed.Show))
+        failed.Catalog.Text = "F001"
+        failed.Button2.PerformClick()
+        Assert.Equal(2, Rows(failed.KeiroGrid).Length)
+    End Sub
+
+    <Fact>
     Public Sub SearchFillsTheFourMastersAndRouteItemsOnlyForCompleteCodes()
         Masters.KeiroCd.Text = "K"
         Masters.Route.Text = "R0002"
@@ -35,6 +45,9 @@ Public Class Form3Tests
         Masters.KeiroCd.Text = "K0000000002"
         Masters.Button1.PerformClick()
         Assert.Equal("1201", Rows(Masters.KRHinmDataGrid).Single()("HINCD"))
+        Masters.Catalog.Text = "NOSUCH"
+        Assert.Contains("NOSUCH", Message(AddressOf Masters.Button1.PerformClick))
+        Assert.Equal(New Integer() {1, 1, 1, 1}, Counts())
     End Sub
 
     <Fact>
@@ -51,6 +64,11 @@ Public Class Form3Tests
 
     <Fact>
     Public Sub ClickingARouteTakesItsCodesAndReloadsAll()
+        Masters.KeiroCd.Text = "X"
+        Masters.Button1.PerformClick()
+        ClickRow(Masters.KeiroGrid, -1)
+        ClickRow(Masters.KeiroRouteGrid, -1)
+        Assert.Equal("X", Masters.KeiroCd.Text)
         For i As Integer = 1 To 2
             Masters.Button2.PerformClick()
             ClickRow(Masters.KeiroGrid, 1)
