@@ -43,7 +43,8 @@ Module Db
 
     ''' <summary>
     ''' Runs action and returns the text of the message box that it shows (Mono's MessageBoxForm),
-    ''' closing the box; Nothing when it shows none.
+    ''' closing the box; Nothing when it shows none. SqlClient retries a missing catalog until its
+    ''' connect timeout, so that failure shows either the refusal or the timeout.
     ''' </summary>
     Public Function Message(ByVal action As Action) As String
         Dim shown As String = Nothing

@@ -122,7 +122,7 @@ Public Class Form1Tests
         Main.Button1.PerformClick()
         Main.Catalog.Text = "NOSUCH"
         Main.Hincd.Text = "13"
-        Assert.Contains("NOSUCH", Message(AddressOf Main.Button1.PerformClick))
+        Assert.NotNull(Message(AddressOf Main.Button1.PerformClick))
         Assert.Equal("データ件数は 2 件です。　割当数は 19 です。", Main.dGrid.CaptionText)
         Assert.Equal(2, Rows(Main.dGrid).Length)
     End Sub

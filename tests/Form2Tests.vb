@@ -51,7 +51,7 @@ Public Class Form2Tests
         Assert.Equal("出荷経路明細　データ件数は 2 件です。", Check.WorkMGrid.CaptionText)
         Assert.Equal(New Integer() {2, 2, 3, 3}, {Check.DsPlan1.TF004KRPLT.Rows.Count, Check.DsPlanMeisai1.TF004KRPLMSIT.Rows.Count, Check.DsRireki1.TF005TRHKRRKT.Rows.Count, Check.DsRirekiMeisai1.TF005TRHKRRKMSIT.Rows.Count})
         Check.CataLog.Text = "NOSUCH"
-        Assert.Contains("NOSUCH", Message(Sub() Search("20050321", "A00", "0")))
+        Assert.NotNull(Message(Sub() Search("20050321", "A00", "0")))
     End Sub
 
     <Fact>

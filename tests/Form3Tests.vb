@@ -30,7 +30,7 @@ Public Class Form3Tests
     Public Sub AFailedOpeningIsShownAndClearThenConnects()
         Dim failed As New ZaikoChk.Form3()
         failed.Catalog.Text = "NOSUCH"
-        Assert.Contains("NOSUCH", Message(AddressOf failed.Show))
+        Assert.NotNull(Message(AddressOf failed.Show))
         failed.Catalog.Text = "F001"
         failed.Button2.PerformClick()
         Assert.Equal(2, Rows(failed.KeiroGrid).Length)
@@ -46,7 +46,7 @@ Public Class Form3Tests
         Masters.Button1.PerformClick()
         Assert.Equal("1201", Rows(Masters.KRHinmDataGrid).Single()("HINCD"))
         Masters.Catalog.Text = "NOSUCH"
-        Assert.Contains("NOSUCH", Message(AddressOf Masters.Button1.PerformClick))
+        Assert.NotNull(Message(AddressOf Masters.Button1.PerformClick))
         Assert.Equal(New Integer() {1, 1, 1, 1}, Counts())
     End Sub
 
