@@ -44,7 +44,7 @@ Partial Public Class Form2
     ''' </summary>
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents SashizuYmd As System.Windows.Forms.TextBox
-    Friend WithEvents SashzuNo As System.Windows.Forms.TextBox
+    Friend WithEvents SashizuNo As System.Windows.Forms.TextBox
     Friend WithEvents TodokeCd As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -140,7 +140,7 @@ Partial Public Class Form2
         Me.Label1 = New System.Windows.Forms.Label
         Me.SashizuYmd = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
-        Me.SashzuNo = New System.Windows.Forms.TextBox
+        Me.SashizuNo = New System.Windows.Forms.TextBox
         Me.Label3 = New System.Windows.Forms.Label
         Me.SashizuEdaNo = New System.Windows.Forms.TextBox
         Me.Label4 = New System.Windows.Forms.Label
@@ -443,13 +443,13 @@ Partial Public Class Form2
         Me.Label2.TabIndex = 6
         Me.Label2.Text = "指図番号:"
         '
-        'SashzuNo
+        'SashizuNo
         '
-        Me.SashzuNo.Location = New System.Drawing.Point(536, 40)
-        Me.SashzuNo.Name = "SashzuNo"
-        Me.SashzuNo.Size = New System.Drawing.Size(64, 19)
-        Me.SashzuNo.TabIndex = 7
-        Me.SashzuNo.Text = ""
+        Me.SashizuNo.Location = New System.Drawing.Point(536, 40)
+        Me.SashizuNo.Name = "SashizuNo"
+        Me.SashizuNo.Size = New System.Drawing.Size(64, 19)
+        Me.SashizuNo.TabIndex = 7
+        Me.SashizuNo.Text = ""
         '
         'Label3
         '
@@ -571,7 +571,7 @@ Partial Public Class Form2
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.SashizuEdaNo)
         Me.Controls.Add(Me.Label3)
-        Me.Controls.Add(Me.SashzuNo)
+        Me.Controls.Add(Me.SashizuNo)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.SashizuYmd)
         Me.Controls.Add(Me.Label1)

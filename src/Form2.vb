@@ -24,7 +24,7 @@ Partial Public Class Form2
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' Clearing every box then searching sends a blank date and bare "%" patterns.
         SashizuYmd.Text = ""
-        SashzuNo.Text = ""
+        SashizuNo.Text = ""
         SashizuEdaNo.Text = ""
         TodokeCd.Text = ""
         Call InitData()
@@ -53,7 +53,7 @@ Partial Public Class Form2
             ' Columns 0, 1 and 11 hold date, instruction number and destination, so the table's
             ' column order must not change.
             Me.SashizuYmd.Text = oCurrentRow(0)
-            Me.SashzuNo.Text = oCurrentRow(1)
+            Me.SashizuNo.Text = oCurrentRow(1)
             ' The blank is written into the row itself, so the row is marked modified and will be
             ' sent by the next Sashizu Update.
             If IsDBNull(oCurrentRow(11)) Then
@@ -77,10 +77,10 @@ Partial Public Class Form2
         ' search.
         If Me.RB1.Checked Then
             Me.SashizuYmd.Text = oCurrentRow(0)
-            Me.SashzuNo.Text = oCurrentRow(1)
+            Me.SashizuNo.Text = oCurrentRow(1)
         ElseIf Me.RB2.Checked = True Then
             Me.SashizuYmd.Text = oCurrentRow(0)
-            Me.SashzuNo.Text = oCurrentRow(1)
+            Me.SashizuNo.Text = oCurrentRow(1)
             Me.SashizuEdaNo.Text = oCurrentRow(2)
 
         End If
@@ -156,7 +156,7 @@ Partial Public Class Form2
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
                 ' The instruction number goes out with a trailing %, so a blank box sends only
                 ' "%", while the date is sent exactly as typed.
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
             End With
             '抽出実行
             Me.daSashizu.Fill(Me.DsSashizu1, "TF004SYKSSZT")
@@ -166,7 +166,7 @@ Partial Public Class Form2
             With Me.daSashizuMeisai.SelectCommand
                 .Connection = hConnection
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
             End With
             '抽出実行
             Me.daSashizuMeisai.Fill(Me.DsSashizuMeisai1, "TF004SYKSSZMSIT")
@@ -175,7 +175,7 @@ Partial Public Class Form2
             With Me.daPlan.SelectCommand
                 .Connection = hConnection
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
             End With
             '抽出実行
             Me.daPlan.Fill(Me.DsPlan1, "TF004KRPLT")
@@ -184,7 +184,7 @@ Partial Public Class Form2
             With Me.daPlanMeisai.SelectCommand
                 .Connection = hConnection
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
             End With
             '抽出実行
             Me.daPlanMeisai.Fill(Me.DsPlanMeisai1, "TF004KRPLMSIT")
@@ -195,7 +195,7 @@ Partial Public Class Form2
             With Me.daKeiro.SelectCommand
                 .Connection = hConnection
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
             End With
             '抽出実行
             Me.daKeiro.Fill(Me.DsKeiro1, "TF004SYKKIRT")
@@ -205,7 +205,7 @@ Partial Public Class Form2
             With Me.daKeiroMeisai.SelectCommand
                 .Connection = hConnection
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
             End With
             '抽出実行
             Me.daKeiroMeisai.Fill(Me.DsKeiroMeisai1, "TF004SYKKIRMSIT")
@@ -214,7 +214,7 @@ Partial Public Class Form2
             With Me.daRireki.SelectCommand
                 .Connection = hConnection
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
                 ' Only the history queries also filter by branch number.
                 .Parameters("@SSZEDB").Value = Me.SashizuEdaNo.Text & "%"
             End With
@@ -226,7 +226,7 @@ Partial Public Class Form2
             With Me.daRirekiMeisai.SelectCommand
                 .Connection = hConnection
                 .Parameters("@SSZB").Value = Me.SashizuYmd.Text
-                .Parameters("@SSZNO").Value = Me.SashzuNo.Text & "%"
+                .Parameters("@SSZNO").Value = Me.SashizuNo.Text & "%"
                 .Parameters("@SSZEDB").Value = Me.SashizuEdaNo.Text & "%"
             End With
             '抽出実行
@@ -316,7 +316,7 @@ Partial Public Class Form2
 
 
         For Each dr In Me.DsSashizu1.TF004SYKSSZT.Rows
-            If dr("SYKSSZB") = Me.SashizuYmd.Text And dr("SKSSZNO") = Me.SashzuNo.Text Then
+            If dr("SYKSSZB") = Me.SashizuYmd.Text And dr("SKSSZNO") = Me.SashizuNo.Text Then
                 ' Keeps characters 3 to 8 of the date box as two-digit groups, so "12345678" is
                 ' written as "34/56/78 00:00:00".
                 dr("HOSTSJIK") = Mid(Me.SashizuYmd.Text, 3, 2) & "/" & Mid(Me.SashizuYmd.Text, 5, 2) & "/" & Mid(Me.SashizuYmd.Text, 7, 2) & " 00:00:00"
@@ -332,14 +332,14 @@ Partial Public Class Form2
         For Each dr In Me.DsRireki1.TF005TRHKRRKT.Rows
             ' These matches are exact, unlike the search, which sends the number with a trailing
             ' %.
-            If dr("SYKSSZB") = Me.SashizuYmd.Text And dr("SSZNO") = Me.SashzuNo.Text And dr("SSZEDB") = Me.SashizuEdaNo.Text Then
+            If dr("SYKSSZB") = Me.SashizuYmd.Text And dr("SSZNO") = Me.SashizuNo.Text And dr("SSZEDB") = Me.SashizuEdaNo.Text Then
                 dr("DENSOBI1") = Me.SashizuYmd.Text
                 dr("DENFLG1") = "1"
             End If
         Next
 
         For Each dr In Me.DsRirekiMeisai1.TF005TRHKRRKMSIT.Rows
-            If dr("SYKSSZB") = Me.SashizuYmd.Text And dr("SSZNO") = Me.SashzuNo.Text And dr("SSZEDB") = Me.SashizuEdaNo.Text Then
+            If dr("SYKSSZB") = Me.SashizuYmd.Text And dr("SSZNO") = Me.SashizuNo.Text And dr("SSZEDB") = Me.SashizuEdaNo.Text Then
                 dr("DENSOBI1") = Me.SashizuYmd.Text
                 dr("DENFLG1") = "1"
             End If

@@ -25,7 +25,7 @@ Public Class Form2Tests
 
     Private Sub Search(ByVal day As String, ByVal number As String, ByVal branch As String)
         Check.SashizuYmd.Text = day
-        Check.SashzuNo.Text = number
+        Check.SashizuNo.Text = number
         Check.SashizuEdaNo.Text = branch
         Check.Button1.PerformClick()
     End Sub
@@ -36,7 +36,7 @@ Public Class Form2Tests
         main.Show()
         main.Button2.PerformClick()
         Dim shown As ZaikoChk.Form2 = Application.OpenForms.OfType(Of ZaikoChk.Form2)().Last()
-        For Each name As String In New String() {"Label1", "Label2", "Label3", "Label4", "Label5", "SashizuYmd", "SashzuNo", "SashizuEdaNo", "TodokeCd", "CataLog", "Button1", "Button2", "Button3", "Button4", "Sashizu", "Plan", "RB1", "RB2", "SashizuTGrid", "SashizuMGrid", "WorkTGrid", "WorkMGrid"}
+        For Each name As String In New String() {"Label1", "Label2", "Label3", "Label4", "Label5", "SashizuYmd", "SashizuNo", "SashizuEdaNo", "TodokeCd", "CataLog", "Button1", "Button2", "Button3", "Button4", "Sashizu", "Plan", "RB1", "RB2", "SashizuTGrid", "SashizuMGrid", "WorkTGrid", "WorkMGrid"}
             Assert.True(shown.Controls.Find(name, True).Single().Visible, name)
         Next
         Assert.Equal("F001", shown.CataLog.Text)
@@ -74,7 +74,7 @@ Public Class Form2Tests
         Search("20050321", "A00", "")
         Check.TodokeCd.Text = "1000001"
         Check.Button3.PerformClick()
-        Assert.Equal("", Check.SashizuYmd.Text & Check.SashzuNo.Text & Check.SashizuEdaNo.Text & Check.TodokeCd.Text)
+        Assert.Equal("", Check.SashizuYmd.Text & Check.SashizuNo.Text & Check.SashizuEdaNo.Text & Check.TodokeCd.Text)
         Assert.Equal("出荷指図　データ件数は 0 件です。", Check.SashizuTGrid.CaptionText)
     End Sub
 
@@ -87,7 +87,7 @@ Public Class Form2Tests
         For i As Integer = 1 To 2
             Search("20050321", "A00", "")
             ClickRow(Check.SashizuTGrid, 1, "OnDoubleClick")
-            Assert.Equal(New String() {"20050321", "A002", ""}, {Check.SashizuYmd.Text, Check.SashzuNo.Text, Check.TodokeCd.Text})
+            Assert.Equal(New String() {"20050321", "A002", ""}, {Check.SashizuYmd.Text, Check.SashizuNo.Text, Check.TodokeCd.Text})
             Assert.Equal("出荷指図　データ件数は 1 件です。", Check.SashizuTGrid.CaptionText)
         Next
     End Sub
@@ -101,12 +101,12 @@ Public Class Form2Tests
         Assert.Empty(Application.OpenForms.OfType(Of ZaikoChk.Form3)())
         Search("20050321", "A00", "1")
         ClickRow(Check.WorkTGrid, 1)
-        Assert.Equal(New String() {"20050321", "A002", "1"}, {Check.SashizuYmd.Text, Check.SashzuNo.Text, Check.SashizuEdaNo.Text})
+        Assert.Equal(New String() {"20050321", "A002", "1"}, {Check.SashizuYmd.Text, Check.SashizuNo.Text, Check.SashizuEdaNo.Text})
         Assert.Equal("出荷経路　データ件数は 1 件です。", Check.WorkTGrid.CaptionText)
         Search("20050321", "A001", "")
         Check.RB2.Checked = True
         ClickRow(Check.WorkTGrid, 2)
-        Assert.Equal(New String() {"20050321", "A001", "11"}, {Check.SashizuYmd.Text, Check.SashzuNo.Text, Check.SashizuEdaNo.Text})
+        Assert.Equal(New String() {"20050321", "A001", "11"}, {Check.SashizuYmd.Text, Check.SashizuNo.Text, Check.SashizuEdaNo.Text})
         Assert.Equal("取引履歴　データ件数は 1 件です。", Check.WorkTGrid.CaptionText)
     End Sub
 
