@@ -86,7 +86,7 @@ Partial Public Class Form2
     Friend WithEvents Sashizu As System.Windows.Forms.RadioButton
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents CataLog As System.Windows.Forms.TextBox
+    Friend WithEvents Catalog As System.Windows.Forms.TextBox
     Friend WithEvents SqlSelectCommand1 As System.Data.SqlClient.SqlCommand
     Friend WithEvents SqlInsertCommand1 As System.Data.SqlClient.SqlCommand
     Friend WithEvents SqlUpdateCommand1 As System.Data.SqlClient.SqlCommand
@@ -136,7 +136,7 @@ Partial Public Class Form2
         Me.RB1 = New System.Windows.Forms.RadioButton
         Me.RB2 = New System.Windows.Forms.RadioButton
         Me.Label5 = New System.Windows.Forms.Label
-        Me.CataLog = New System.Windows.Forms.TextBox
+        Me.Catalog = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.SashizuYmd = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
@@ -411,13 +411,13 @@ Partial Public Class Form2
         Me.Label5.TabIndex = 2
         Me.Label5.Text = "DB Catalog:"
         '
-        'CataLog
+        'Catalog
         '
-        Me.CataLog.Location = New System.Drawing.Point(400, 40)
-        Me.CataLog.Name = "CataLog"
-        Me.CataLog.Size = New System.Drawing.Size(56, 19)
-        Me.CataLog.TabIndex = 3
-        Me.CataLog.Text = "F001"
+        Me.Catalog.Location = New System.Drawing.Point(400, 40)
+        Me.Catalog.Name = "Catalog"
+        Me.Catalog.Size = New System.Drawing.Size(56, 19)
+        Me.Catalog.TabIndex = 3
+        Me.Catalog.Text = "F001"
         '
         'Label1
         '
@@ -575,7 +575,7 @@ Partial Public Class Form2
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.SashizuYmd)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.CataLog)
+        Me.Controls.Add(Me.Catalog)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.GroupBox1)
         Me.Controls.Add(Me.Group1)

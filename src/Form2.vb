@@ -126,7 +126,7 @@ Partial Public Class Form2
         ' keep their rows and later ones stay empty; the grids below are still rebound.
         Try
             Dim oDbConnect As New DbConnect
-            Call oDbConnect.ConnectDb(Me.CataLog.Text, hConnection)
+            Call oDbConnect.ConnectDb(Me.Catalog.Text, hConnection)
             ' Mono's DataGrid loses its rows and later clicks when a bound table is cleared and
             ' filled, so the grids are unbound here; the Set* routines below bind them again.
             SashizuTGrid.DataSource = Nothing

@@ -36,10 +36,10 @@ Public Class Form2Tests
         main.Show()
         main.Button2.PerformClick()
         Dim shown As ZaikoChk.Form2 = Application.OpenForms.OfType(Of ZaikoChk.Form2)().Last()
-        For Each name As String In New String() {"Label1", "Label2", "Label3", "Label4", "Label5", "SashizuYmd", "SashizuNo", "SashizuEdaNo", "TodokeCd", "CataLog", "Button1", "Button2", "Button3", "Button4", "Sashizu", "Plan", "RB1", "RB2", "SashizuTGrid", "SashizuMGrid", "WorkTGrid", "WorkMGrid"}
+        For Each name As String In New String() {"Label1", "Label2", "Label3", "Label4", "Label5", "SashizuYmd", "SashizuNo", "SashizuEdaNo", "TodokeCd", "Catalog", "Button1", "Button2", "Button3", "Button4", "Sashizu", "Plan", "RB1", "RB2", "SashizuTGrid", "SashizuMGrid", "WorkTGrid", "WorkMGrid"}
             Assert.True(shown.Controls.Find(name, True).Single().Visible, name)
         Next
-        Assert.Equal("F001", shown.CataLog.Text)
+        Assert.Equal("F001", shown.Catalog.Text)
     End Sub
 
     <Fact>
@@ -50,7 +50,7 @@ Public Class Form2Tests
         Assert.Equal("出荷経路　データ件数は 2 件です。", Check.WorkTGrid.CaptionText)
         Assert.Equal("出荷経路明細　データ件数は 2 件です。", Check.WorkMGrid.CaptionText)
         Assert.Equal(New Integer() {2, 2, 3, 3}, {Check.DsPlan1.TF004KRPLT.Rows.Count, Check.DsPlanMeisai1.TF004KRPLMSIT.Rows.Count, Check.DsRireki1.TF005TRHKRRKT.Rows.Count, Check.DsRirekiMeisai1.TF005TRHKRRKMSIT.Rows.Count})
-        Check.CataLog.Text = "NOSUCH"
+        Check.Catalog.Text = "NOSUCH"
         Assert.NotNull(Message(Sub() Search("20050321", "A00", "0")))
     End Sub
 
