@@ -55,10 +55,10 @@ Public Class Form3
     End Sub
 
     Private Sub KeiroGrid_Click(ByVal sender As Object, ByVal ne As System.EventArgs) Handles KeiroGrid.Click
-        Dim dg As BindingManagerBase = KeiroGrid.BindingContext(KeiroGrid.DataSource, KeiroGrid.DataMember)
+        Dim bm As BindingManagerBase = KeiroGrid.BindingContext(KeiroGrid.DataSource, KeiroGrid.DataMember)
         ' A search that found nothing leaves no current row to take.
-        If dg.Count = 0 Then Exit Sub
-        Dim dv As DataRowView = CType(dg.Current, DataRowView)
+        If bm.Count = 0 Then Exit Sub
+        Dim dv As DataRowView = CType(bm.Current, DataRowView)
         Dim dr As DataRow = dv.Row
 
         ' Indexes follow the column order of the route select (0 KEIROCD, 5 IDMTCD, 7 IDSKCD, 24
@@ -80,9 +80,9 @@ Public Class Form3
     '   経路ルートマスタデータグリッドクリック
     '-----------------------------------------------------------------
     Private Sub KeiroRouteGrid_Click(ByVal sender As Object, ByVal ne As System.EventArgs) Handles KeiroRouteGrid.Click
-        Dim dg As BindingManagerBase = KeiroRouteGrid.BindingContext(KeiroRouteGrid.DataSource, KeiroRouteGrid.DataMember)
-        If dg.Count = 0 Then Exit Sub
-        Dim dv As DataRowView = CType(dg.Current, DataRowView)
+        Dim bm As BindingManagerBase = KeiroRouteGrid.BindingContext(KeiroRouteGrid.DataSource, KeiroRouteGrid.DataMember)
+        If bm.Count = 0 Then Exit Sub
+        Dim dv As DataRowView = CType(bm.Current, DataRowView)
         Dim dr As DataRow = dv.Row
 
         ' Column 0 is KEIROCD and column 1 is RUTCD in the path-route select.
