@@ -112,10 +112,10 @@ Public Class Form3
         ' connection.
         Me.daKeiroM.SelectCommand.Connection = hConnection                                              'コネクション
         ' The trailing "%" makes each LIKE a prefix match, so an empty box matches every row.
-        Me.daKeiroM.SelectCommand.Parameters.Item("@KEIROCD").Value = Me.KeiroCd.Text + ("%")           '経路コード
-        Me.daKeiroM.SelectCommand.Parameters.Item("@IDMTCD").Value = Me.ShukaCd.Text + ("%")            '出荷元
-        Me.daKeiroM.SelectCommand.Parameters.Item("@IDSKCD").Value = Me.TodokeCd.Text + ("%")           '届け先
-        Me.daKeiroM.SelectCommand.Parameters.Item("@RUTCD").Value = Me.Route.Text + ("%")               'ルート
+        Me.daKeiroM.SelectCommand.Parameters.Item("@KEIROCD").Value = Me.KeiroCd.Text + "%"             '経路コード
+        Me.daKeiroM.SelectCommand.Parameters.Item("@IDMTCD").Value = Me.ShukaCd.Text + "%"              '出荷元
+        Me.daKeiroM.SelectCommand.Parameters.Item("@IDSKCD").Value = Me.TodokeCd.Text + "%"             '届け先
+        Me.daKeiroM.SelectCommand.Parameters.Item("@RUTCD").Value = Me.Route.Text + "%"                 'ルート
 
         Me.daKeiroM.Fill(Me.DsKeiroM1, "TF001KEIROM")                                                   'データセット
         Me.KeiroGrid.DataSource = Me.DsKeiroM1.TF001KEIROM
@@ -135,7 +135,7 @@ Public Class Form3
         Me.KeiroRouteGrid.CaptionText = "経路ルートマスタ"
 
         Me.daKeiroRouteM.SelectCommand.Connection = hConnection                                         'コネクション
-        Me.daKeiroRouteM.SelectCommand.Parameters.Item("@KEIROCD").Value = Me.KeiroCd.Text + ("%")      '経路コード
+        Me.daKeiroRouteM.SelectCommand.Parameters.Item("@KEIROCD").Value = Me.KeiroCd.Text + "%"        '経路コード
         Me.daKeiroRouteM.SelectCommand.Parameters.Item("@RUTCD").Value = Me.Route.Text + "%"            'ルート
 
         Me.daKeiroRouteM.Fill(Me.DsKeiroRouteM1, "TF001KRRTM")                                          'データセット
