@@ -135,8 +135,8 @@ Friend Class Form1
         Me.dGrid2.DataSource = Nothing
         Me.DsWariate1.Clear()
         Me.DsWariateMeisai1.Clear()
-        Me.dGrid.ReadOnly() = True
-        Me.dGrid2.ReadOnly() = True
+        Me.dGrid.ReadOnly = True
+        Me.dGrid2.ReadOnly = True
         '-- Connectionオブジェクトの作成
         Me.daWariate.SelectCommand.Connection = hConnection
         Me.daWariate.SelectCommand.Parameters("@WEEK").Value = Me.Week.Text
@@ -178,8 +178,8 @@ Friend Class Form1
         Me.dGrid2.DataSource = Nothing
         Me.DsHanbai1.Clear()
         Me.DsHanbaiMeisai1.Clear()
-        Me.dGrid.ReadOnly() = True
-        Me.dGrid2.ReadOnly() = True
+        Me.dGrid.ReadOnly = True
+        Me.dGrid2.ReadOnly = True
         '-- Connectionオブジェクトの作成
         Me.daHanbai.SelectCommand.Connection = hConnection
         Me.daHanbai.SelectCommand.Parameters("@WEEK").Value = Me.Week.Text
@@ -223,8 +223,8 @@ Friend Class Form1
         Me.dGrid2.DataSource = Nothing
         Me.DsSaien1.Clear()
         Me.DsSaienMeisai1.Clear()
-        Me.dGrid.ReadOnly() = True
-        Me.dGrid2.ReadOnly() = True
+        Me.dGrid.ReadOnly = True
+        Me.dGrid2.ReadOnly = True
         '-- Connectionオブジェクトの作成
         Me.daSaien.SelectCommand.Connection = hConnection
         Me.daSaien.SelectCommand.Parameters("@WEEK").Value = Me.Week.Text
